@@ -1,0 +1,53 @@
+Partial Class Form1A_Table
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
+    Friend WithEvents ButtonItem_Datei As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_SaveXls As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_DataPath As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_Exit As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_Daten As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_PrintPreview As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_Print As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_ExportXml As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_ExportXls As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_SavelXlsTab As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_SaveXlsSemi As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem11 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_Math As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_Extras As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_ReadOnly As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BT_TableResize As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem8 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_Settings As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Bar2 As DevComponents.DotNetBar.Bar
+    Friend WithEvents LabelDataFile As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents Label_Filter As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelDemo As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents GroupPanel1 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents LB_CurrentNameId As DevComponents.DotNetBar.LabelX
+    Friend WithEvents dgv1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewX1 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents BindingNavigatorEx1 As DevComponents.DotNetBar.Controls.BindingNavigatorEx
+    Friend WithEvents BindingNavigatorCountItem As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents BindingNavigatorMoveFirstItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorMovePreviousItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorPositionItem As DevComponents.DotNetBar.TextBoxItem
+    Friend WithEvents BindingNavigatorMoveNextItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorMoveLastItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorAddNewItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorDeleteItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem7 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem6 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem16 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents GroupPanel5 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents BindingNavigatorEx2 As DevComponents.DotNetBar.Controls.BindingNavigatorEx
+    Friend WithEvents BindingNavigatorAddNewItem1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorCountItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents BindingNavigatorMoveFirstItem1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorMovePreviousItem1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorPositionItem1 As DevComponents.DotNetBar.TextBoxItem
+    Friend WithEvents BindingNavigatorMoveNextItem1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorMoveLastItem1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorDeleteItem1 As DevComponents.DotNetBar.ButtonItem
+End Class
