@@ -151,6 +151,7 @@ Public Class Form1
         ' This replaces the default "JobList.txt", so each data file gets its own job list. For
         ' example, "C:\Daten\job.xml" gives "C:\Daten\job.xml.job.txt".
         _FileJobList = LabelDataFile.Text & ".job.txt"
+        ReadConfFile(_FileJobList)
 
         If LogStartStop = True Then
             Dim LOG As New Class_WriteBlock

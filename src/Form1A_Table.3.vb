@@ -117,7 +117,7 @@ Partial Public Class Form1A_Table
     End Sub
 
 
-    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem8.Click
         ReadMitarbeiterValues()
         Call CalcZeiten()
         SuperTabControl1.SelectedTabIndex = 1
@@ -244,7 +244,7 @@ Partial Public Class Form1A_Table
     ''' Sums xTime over the rows the current filter lets through. Rows whose xTime is empty or not a
     ''' TimeSpan are skipped. xValue is summed separately from xTime.
     ''' </summary>
-    Private Sub CalcZeiten()
+    Private Sub CalcZeiten() Handles ButtonItem_Math.Click
         PanelNoData.Visible = False
 
         Me.Cursor = Cursors.WaitCursor
@@ -422,7 +422,7 @@ Partial Public Class Form1A_Table
         ButtonItem_ReadOnly.Checked = DataGridViewX1.ReadOnly
     End Sub
 
-    Private Sub ButtonItem_ReadOnly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_ReadOnly.Click
+    Private Sub ButtonItem_ReadOnly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_ReadOnly.CheckedChanged
         DataGridViewX1.ReadOnly = ButtonItem_ReadOnly.Checked
     End Sub
 

@@ -99,4 +99,108 @@ Partial Public Class Form1A_Table
     Public streamToPrint As System.IO.StreamReader
     Public printFont As System.Drawing.Font
 
+    'print
+    Private Sub ButtonItem_Print_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem_Print.Click
+        PreparePrintArtikel()
+        PrintDocument1.Print()
+    End Sub
+
+    ''' <summary>
+    ''' Fills dgv1 with the rows of the times table, in just the columns whose PrintingFlag is set,
+    ''' and makes it the landscape print source.
+    ''' </summary>
+    Private Sub PreparePrintArtikel()
+        Dim fields() As String = {"Index", "Id", "Type", "DateStart", "DateEnd", "User", "OrderID", "Job", "xValue", "xTime", "xInfo1"}
+        Dim flags() As Boolean = {Form1.PrintingFlag_Index, Form1.PrintingFlag_Id, Form1.PrintingFlag_Type, Form1.PrintingFlag_DateStart, Form1.PrintingFlag_DateEnd,
+                                  Form1.PrintingFlag_MitarbeiterID, Form1.PrintingFlag_OrderID, Form1.PrintingFlag_Job, Form1.PrintingFlag_xValue1, Form1.PrintingFlag_xTime1, Form1.PrintingFlag_xInfo1}
+        Dim printed As New List(Of String)
+        dgv1.Rows.Clear()
+        dgv1.Columns.Clear()
+        For i As Integer = 0 To fields.Length - 1
+            If flags(i) Then
+                dgv1.Columns.Add(fields(i), DataGridViewX1.Columns(fields(i)).HeaderText)
+                printed.Add(fields(i))
+            End If
+        Next
+        If printed.Count > 0 Then
+            For Each drv As DataRowView In Form1.BindingSource1
+                dgv1.Rows.Add(printed.Select(Function(f) ParseValueDRV(drv, f)).ToArray())
+            Next
+        End If
+        DruckQuelleDGV = dgv1
+        DruckHeader = Me.Text
+        PrintDocument1.DefaultPageSettings.Landscape = True
+    End Sub
+
+    Private Sub PrintDocument1_BeginPrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        nRowPos = 0
+        nPageNo = 1
+        oStringFormat = New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
+    End Sub
+
+    ''' <summary>
+    ''' Draws the header, the column titles and as many rows of DruckQuelleDGV as fit on the page;
+    ''' the rest follow on the next pages.
+    ''' </summary>
+    Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim bounds As Rectangle = e.MarginBounds
+        Dim rowHeight As Integer = DruckQuelleDGV.Font.Height + 6
+        Dim colWidth As Integer = bounds.Width \ Math.Max(1, DruckQuelleDGV.Columns.Count)
+        Dim y As Integer = bounds.Top
+        Using headerFont As New Font(DruckQuelleDGV.Font.FontFamily, 12, FontStyle.Bold)
+            e.Graphics.DrawString(DruckHeader, headerFont, Brushes.Black, bounds.Left, y)
+            y += headerFont.Height + 10
+        End Using
+        NewPage = True
+        Do
+            Dim x As Integer = bounds.Left
+            For Each col As DataGridViewColumn In DruckQuelleDGV.Columns
+                Dim cell As New Rectangle(x, y, colWidth, rowHeight)
+                e.Graphics.DrawRectangle(Pens.Black, cell)
+                Dim text As String = If(NewPage, col.HeaderText, CStr(DruckQuelleDGV.Rows(nRowPos).Cells(col.Index).Value))
+                e.Graphics.DrawString(text, DruckQuelleDGV.Font, Brushes.Black, cell, oStringFormat)
+                x += colWidth
+            Next
+            If Not NewPage Then nRowPos += 1
+            NewPage = False
+            y += rowHeight
+        Loop While nRowPos < DruckQuelleDGV.Rows.Count AndAlso y + rowHeight <= bounds.Bottom
+        e.Graphics.DrawString("Seite " & nPageNo.ToString, DruckQuelleDGV.Font, Brushes.Black, bounds.Left, bounds.Bottom + 5)
+        nPageNo += 1
+        e.HasMorePages = nRowPos < DruckQuelleDGV.Rows.Count
+    End Sub
+
+    Private Sub BT_TableResize_Click(sender As System.Object, e As System.EventArgs) Handles BT_TableResize.Click
+        DataGridViewX1.AutoResizeColumns()
+    End Sub
+
+    'Rohdaten
+    Private Sub ButtonItem11_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem11.Click
+        Dim frm As New Form3_Tabelle
+        frm.Text = sender.Text
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub ButtonItem_ExportXml_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem_ExportXml.Click
+        Dim fSavefile As New SaveFileDialog With {.DefaultExt = "xml", .OverwritePrompt = True, .Filter = "XML Datei (*.xml)|*.xml"}
+        If fSavefile.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+            SaveFile2XML(Form1.DS1, Form1._DataTable1, fSavefile.FileName, True)
+        End If
+    End Sub
+
+    Private Sub ButtonItem_SaveXlsSemi_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem_SaveXlsSemi.Click
+        SaveFile2XLS(";"c, DataGridViewX1)
+    End Sub
+
+    Private Sub ButtonItem_SavelXlsTab_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem_SavelXlsTab.Click
+        SaveFile2XLS(ControlChars.Tab, DataGridViewX1)
+    End Sub
+
+    Private Sub ButtonItem_Settings_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem_Settings.Click
+        Dim frm As New Form_Setup
+        frm.myDGV = DataGridViewX1
+        frm.Text = sender.Text
+        frm.ShowDialog()
+    End Sub
+
 End Class

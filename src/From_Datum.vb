@@ -1,0 +1,2 @@
+Public Class From_Datum
+End Class

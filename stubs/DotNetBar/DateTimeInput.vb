@@ -1,0 +1,78 @@
+' Stand-in for the DevComponents DotNetBar control library (commercial, not to be had here):
+' the date input, built on the Windows Forms DateTimePicker, with an empty state.
+Imports DevComponents.DotNetBar
+
+Namespace DevComponents.Editors.DateTimeAdv
+
+    ''' <summary>A date field. Text is the value as the culture's short date, or "" while empty;
+    ''' assigning a date text sets the value, assigning "" empties it.</summary>
+    Public Class DateTimeInput
+        Inherits DateTimePicker
+        Implements ISupportInitialize
+
+        Private _empty As Boolean = True
+        Private _allowEmpty As Boolean = True
+
+        Public Sub New()
+            MyBase.Format = DateTimePickerFormat.Custom
+            CustomFormat = " "
+        End Sub
+
+        Public Property BackgroundStyle As New ElementStyle
+        Public Property ButtonDropDown As New InputButtonSettings
+        Public Property MonthCalendar As New MonthCalendarSettings
+        Public Property IsPopupCalendarOpen As Boolean
+        Public Property Style As eDotNetBarStyle
+        Public Shadows Property Format As eDateTimePickerFormat = eDateTimePickerFormat.Short
+
+        ''' <summary>Without an empty state the field starts with today's date.</summary>
+        Public Property AllowEmptyState As Boolean
+            Get
+                Return _allowEmpty
+            End Get
+            Set(value As Boolean)
+                _allowEmpty = value
+                If Not value AndAlso _empty Then Me.Value = Date.Today
+            End Set
+        End Property
+
+        Public Shadows Property Value As Date
+            Get
+                Return If(_empty, Date.MinValue, MyBase.Value)
+            End Get
+            Set(value As Date)
+                _empty = False
+                CustomFormat = Nothing
+                MyBase.Format = If(Format = eDateTimePickerFormat.Long, DateTimePickerFormat.Long, DateTimePickerFormat.Short)
+                MyBase.Value = value
+            End Set
+        End Property
+
+        Public Overrides Property Text As String
+            Get
+                Return If(_empty, "", MyBase.Value.ToShortDateString())
+            End Get
+            Set(value As String)
+                If String.IsNullOrEmpty(value) AndAlso _allowEmpty Then
+                    _empty = True
+                    MyBase.Format = DateTimePickerFormat.Custom
+                    CustomFormat = " "
+                ElseIf Not String.IsNullOrEmpty(value) Then
+                    Me.Value = Date.Parse(value)
+                End If
+            End Set
+        End Property
+
+        Protected Overrides Sub OnValueChanged(e As EventArgs)
+            If _empty AndAlso Focused Then Me.Value = MyBase.Value
+            MyBase.OnValueChanged(e)
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+End Namespace
