@@ -1,0 +1,153 @@
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program once, on a thread of its own, the way its start does (My.Application with
+''' Form1 as main form), and runs each test step on that thread. The dialogs that the program opens
+''' are answered in turn by the answers handed to Run; a dialog without an answer fails the step.
+''' </summary>
+Public Module Ui
+
+    Private ReadOnly Answers As New Queue(Of Action(Of Form))
+    Private ReadOnly Answered As New HashSet(Of Form)
+    Private ReadOnly Errors As New List(Of Exception)
+    Private Marshal As Control
+
+    ''' <summary>Caption and text of each dialog of the last step, in the order they opened.</summary>
+    Public ReadOnly Seen As New List(Of String)
+
+    ''' <summary>The program's main window; reached on the program's thread only.</summary>
+    Public Function Main() As Form1
+        Return BDE_JobNTime20.My.MyProject.Forms.Form1
+    End Function
+
+    Private Sub Start()
+        Dim ready As New ManualResetEventSlim
+        Answers.Enqueue(Use(Of Form_User)(Sub(f)
+                                              f.TextBoxUser.Text = "tester"
+                                              f.ButtonX1.PerformClick()
+                                          End Sub))
+        Answers.Enqueue(Use(Of Form_Open)(Sub(f) f.ButtonX_Demo.PerformClick()))
+        Dim t As New Thread(Sub()
+                                Marshal = New Control
+                                Marshal.CreateControl()
+                                Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                AddHandler timer.Tick, AddressOf AnswerDialog
+                                timer.Start()
+                                AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
+                                ready.Set()
+                                BDE_JobNTime20.My.MyProject.Application.Run(New String() {})
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        ready.Wait()
+        Dim started As Date = Date.Now
+        While Pending() > 0 AndAlso Date.Now - started < TimeSpan.FromSeconds(60)
+            Thread.Sleep(50)
+        End While
+    End Sub
+
+    ' Answers not used yet and answered dialogs still open.
+    Private Function Pending() As Integer
+        SyncLock Answers
+            Return Answers.Count + Answered.Count
+        End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' Runs the step on the program's thread; each dialog that opens meanwhile gets the next answer.
+    ''' </summary>
+    Public Sub Run(action As Action(Of Form1), ParamArray answersInTurn As Action(Of Form)())
+        If Marshal Is Nothing Then Start()
+        Seen.Clear()
+        SyncLock Answers
+            For Each answer In answersInTurn
+                Answers.Enqueue(answer)
+            Next
+        End SyncLock
+        Dim done = Marshal.BeginInvoke(Sub()
+                                           Try
+                                               action(Main())
+                                           Catch ex As Exception
+                                               Errors.Add(ex)
+                                           End Try
+                                       End Sub)
+        If Not done.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(90)) Then Throw New TimeoutException("The step did not end; open dialogs: " & String.Join(", ", Seen))
+        Dim left As Integer
+        SyncLock Answers
+            left = Answers.Count
+            Answers.Clear()
+        End SyncLock
+        If Errors.Count > 0 Then
+            Dim first As Exception = Errors(0)
+            Errors.Clear()
+            ExceptionDispatchInfo.Capture(first).Throw()
+        End If
+        If left > 0 Then Throw New Exception(left & " answers were not used; dialogs seen: " & String.Join(" | ", Seen))
+    End Sub
+
+    Private Sub AnswerDialog(sender As Object, e As EventArgs)
+        Dim dialog As Form = Nothing
+        SyncLock Answers
+            For Each f As Form In Application.OpenForms
+                If f.Modal AndAlso f.Visible AndAlso Not Answered.Contains(f) Then dialog = f
+            Next
+        End SyncLock
+        If dialog Is Nothing Then Return
+        SyncLock Answers
+            Answered.Add(dialog)
+        End SyncLock
+        AddHandler dialog.FormClosed, Sub(s, a)
+                                          SyncLock Answers
+                                              Answered.Remove(dialog)
+                                          End SyncLock
+                                      End Sub
+        Dim message = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Seen.Add(dialog.Text & ": " & If(message Is Nothing, "", CStr(message.GetValue(dialog))))
+        Dim answer As Action(Of Form) = Nothing
+        SyncLock Answers
+            If Answers.Count > 0 Then answer = Answers.Dequeue()
+        End SyncLock
+        Try
+            If answer Is Nothing Then Throw New Exception("Dialog without an answer: " & Seen.Last())
+            answer(dialog)
+        Catch ex As Exception
+            Errors.Add(ex)
+            If Not dialog.IsDisposed Then dialog.DialogResult = DialogResult.Cancel
+        End Try
+    End Sub
+
+    ''' <summary>Acts on the dialog, a form of the program, as the user does.</summary>
+    Public Function Use(Of T As Form)(act As Action(Of T)) As Action(Of Form)
+        Return Sub(f)
+                   Application.DoEvents()
+                   act(DirectCast(f, T))
+               End Sub
+    End Function
+
+    ''' <summary>Answers a message box with the given button.</summary>
+    Public Function Press(result As DialogResult) As Action(Of Form)
+        Return Sub(f) f.DialogResult = result
+    End Function
+
+    ''' <summary>Types the text into an input box and presses OK.</summary>
+    Public Function Type(text As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.OfType(Of TextBox)().First().Text = text
+                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Enters the path in a file dialog and presses Save or Open.</summary>
+    Public Function Choose(path As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+               End Sub
+    End Function
+
+End Module
