@@ -114,6 +114,7 @@ Partial Public Class Form1A_Table
         Dim flags() As Boolean = {Form1.PrintingFlag_Index, Form1.PrintingFlag_Id, Form1.PrintingFlag_Type, Form1.PrintingFlag_DateStart, Form1.PrintingFlag_DateEnd,
                                   Form1.PrintingFlag_MitarbeiterID, Form1.PrintingFlag_OrderID, Form1.PrintingFlag_Job, Form1.PrintingFlag_xValue1, Form1.PrintingFlag_xTime1, Form1.PrintingFlag_xInfo1}
         Dim printed As New List(Of String)
+        dgv1.AllowUserToAddRows = False
         dgv1.Rows.Clear()
         dgv1.Columns.Clear()
         For i As Integer = 0 To fields.Length - 1

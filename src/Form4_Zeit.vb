@@ -65,6 +65,7 @@ Public Class Form4_Zeit
 
         '''''''''''''''''''MY NAME TEXT
         Mydrv = Form1.BindingSource_Name.Item(Mysearch)
+        MyUserName = ParseValueDRV(Mydrv, "NameId")
         MyUserName1 = ParseValueDRV(Mydrv, "Name1")
         '''''''''''''''''''''NACHRICHT LADEN
         MyMessage1 = ParseValueDRV(Mydrv, "Message1")

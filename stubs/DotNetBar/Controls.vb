@@ -109,8 +109,30 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property BackgroundStyle As New ElementStyle
     End Class
 
+    ''' <summary>A data grid; removing a row of a bound grid removes its item from the data source.</summary>
     Public Class DataGridViewX
         Inherits DataGridView
+
+        Protected Overrides Function CreateRowsInstance() As DataGridViewRowCollection
+            Return New BoundRowCollection(Me)
+        End Function
+
+        Private Class BoundRowCollection
+            Inherits DataGridViewRowCollection
+
+            Public Sub New(grid As DataGridView)
+                MyBase.New(grid)
+            End Sub
+
+            Public Overrides Sub Remove(row As DataGridViewRow)
+                Dim source As IList = TryCast(ListBindingHelper.GetList(DataGridView.DataSource, DataGridView.DataMember), IList)
+                If source Is Nothing OrElse row.DataBoundItem Is Nothing Then
+                    MyBase.Remove(row)
+                Else
+                    source.Remove(row.DataBoundItem)
+                End If
+            End Sub
+        End Class
     End Class
 
     Public Class DataGridViewLabelXColumn

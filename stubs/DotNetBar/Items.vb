@@ -360,6 +360,7 @@ Namespace DevComponents.DotNetBar.Controls
                     RemoveHandler _source.PositionChanged, AddressOf ShowPosition
                     RemoveHandler _source.ListChanged, AddressOf ShowPosition
                 End If
+                If _source Is Nothing Then HookButtons()
                 _source = value
                 AddHandler _source.PositionChanged, AddressOf ShowPosition
                 AddHandler _source.ListChanged, AddressOf ShowPosition
@@ -367,8 +368,8 @@ Namespace DevComponents.DotNetBar.Controls
             End Set
         End Property
 
-        Protected Overrides Sub OnCreateControl()
-            MyBase.OnCreateControl()
+        ' The buttons are handed over before the BindingSource; they are joined once, with the first one.
+        Private Sub HookButtons()
             Hook(MoveFirstButton, Sub() _source.MoveFirst())
             Hook(MovePreviousButton, Sub() _source.MovePrevious())
             Hook(MoveNextButton, Sub() _source.MoveNext())
@@ -379,6 +380,14 @@ Namespace DevComponents.DotNetBar.Controls
 
         Private Sub Hook(button As ButtonItem, action As Action)
             If button IsNot Nothing Then AddHandler button.Click, Sub(s, e) If _source IsNot Nothing Then action()
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso _source IsNot Nothing Then
+                RemoveHandler _source.PositionChanged, AddressOf ShowPosition
+                RemoveHandler _source.ListChanged, AddressOf ShowPosition
+            End If
+            MyBase.Dispose(disposing)
         End Sub
 
         Private Sub ShowPosition(sender As Object, e As EventArgs)

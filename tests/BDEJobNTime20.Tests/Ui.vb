@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -24,7 +23,9 @@ Public Module Ui
         Return BDE_JobNTime20.My.MyProject.Forms.Form1
     End Function
 
-    Private Sub Start()
+    ''' <summary>Starts the program unless it runs; a test calls it to read the data before its first step.</summary>
+    Public Sub Start()
+        If Marshal IsNot Nothing Then Return
         Dim ready As New ManualResetEventSlim
         Answers.Enqueue(Use(Of Form_User)(Sub(f)
                                               f.TextBoxUser.Text = "tester"
@@ -49,6 +50,8 @@ Public Module Ui
         While Pending() > 0 AndAlso Date.Now - started < TimeSpan.FromSeconds(60)
             Thread.Sleep(50)
         End While
+        ' Waits for the rest of the start, which opens the chosen data file.
+        Marshal.Invoke(New Action(Sub() Return))
     End Sub
 
     ' Answers not used yet and answered dialogs still open.
@@ -62,7 +65,7 @@ Public Module Ui
     ''' Runs the step on the program's thread; each dialog that opens meanwhile gets the next answer.
     ''' </summary>
     Public Sub Run(action As Action(Of Form1), ParamArray answersInTurn As Action(Of Form)())
-        If Marshal Is Nothing Then Start()
+        Start()
         Seen.Clear()
         SyncLock Answers
             For Each answer In answersInTurn
@@ -85,7 +88,7 @@ Public Module Ui
         If Errors.Count > 0 Then
             Dim first As Exception = Errors(0)
             Errors.Clear()
-            ExceptionDispatchInfo.Capture(first).Throw()
+            Throw New Exception(first.Message & " (dialogs: " & String.Join(" | ", Seen) & ")", first)
         End If
         If left > 0 Then Throw New Exception(left & " answers were not used; dialogs seen: " & String.Join(" | ", Seen))
     End Sub
@@ -112,13 +115,16 @@ Public Module Ui
         SyncLock Answers
             If Answers.Count > 0 Then answer = Answers.Dequeue()
         End SyncLock
-        Try
-            If answer Is Nothing Then Throw New Exception("Dialog without an answer: " & Seen.Last())
-            answer(dialog)
-        Catch ex As Exception
-            Errors.Add(ex)
-            If Not dialog.IsDisposed Then dialog.DialogResult = DialogResult.Cancel
-        End Try
+        ' The answer runs as a message of its own, so that the timer ticks on for the dialogs it opens.
+        Marshal.BeginInvoke(Sub()
+                                Try
+                                    If answer Is Nothing Then Throw New Exception("Dialog without an answer: " & Seen.Last())
+                                    answer(dialog)
+                                Catch ex As Exception
+                                    Errors.Add(ex)
+                                    If Not dialog.IsDisposed Then dialog.DialogResult = DialogResult.Cancel
+                                End Try
+                            End Sub)
     End Sub
 
     ''' <summary>Acts on the dialog, a form of the program, as the user does.</summary>
@@ -148,6 +154,30 @@ Public Module Ui
                    f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
                    f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
                End Sub
+    End Function
+
+    ''' <summary>
+    ''' The answers that enter the admin area through its tile with the admin password, act in the
+    ''' admin window and close it; the inner answers are for the dialogs that act opens.
+    ''' </summary>
+    Public Function InAdmin(act As Action(Of Form1A_Table), ParamArray inner As Action(Of Form)()) As Action(Of Form)()
+        Dim password As String = Form1._GBAdminPassword
+        ' The closed window is disposed, so that it does not follow the data of later tests.
+        Return {Type(password), Use(Of Form1A_Table)(Sub(t)
+                                                         AddHandler t.FormClosed, Sub() Marshal.BeginInvoke(New Action(AddressOf t.Dispose))
+                                                         act(t)
+                                                         t.Close()
+                                                     End Sub)}.Concat(inner).ToArray()
+    End Function
+
+    ''' <summary>Makes the staff member with this id the current one.</summary>
+    Public Sub SelectStaff(id As String)
+        Main().BindingSource_Name.Position = Main().BindingSource_Name.Find("NameId", id)
+    End Sub
+
+    ''' <summary>A new file name in the temp folder.</summary>
+    Public Function TempFile(extension As String) As String
+        Return Path.Combine(Path.GetTempPath(), "jnt-" & Guid.NewGuid().ToString("N") & extension)
     End Function
 
 End Module
