@@ -54,9 +54,19 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property StyleMouseOver As New ElementStyle
     End Class
 
+    ''' <summary>A label whose text may hold markup tags; it shows the text without them.</summary>
     Public Class ReflectionLabel
         Inherits Label
         Public Property BackgroundStyle As New ElementStyle
+
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = System.Text.RegularExpressions.Regex.Replace(If(value, ""), "<[^>]*>", "")
+            End Set
+        End Property
     End Class
 
     ''' <summary>A text box; ButtonCustom shows a button inside it that raises ButtonCustomClick.</summary>

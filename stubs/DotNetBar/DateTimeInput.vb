@@ -23,7 +23,17 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public Property MonthCalendar As New MonthCalendarSettings
         Public Property IsPopupCalendarOpen As Boolean
         Public Property Style As eDotNetBarStyle
-        Public Shadows Property Format As eDateTimePickerFormat = eDateTimePickerFormat.Short
+        Private _format As eDateTimePickerFormat = eDateTimePickerFormat.Short
+
+        Public Shadows Property Format As eDateTimePickerFormat
+            Get
+                Return _format
+            End Get
+            Set(value As eDateTimePickerFormat)
+                _format = value
+                If Not _empty Then MyBase.Format = If(value = eDateTimePickerFormat.Long, DateTimePickerFormat.Long, DateTimePickerFormat.Short)
+            End Set
+        End Property
 
         ''' <summary>Without an empty state the field starts with today's date.</summary>
         Public Property AllowEmptyState As Boolean
@@ -43,7 +53,7 @@ Namespace DevComponents.Editors.DateTimeAdv
             Set(value As Date)
                 _empty = False
                 CustomFormat = Nothing
-                MyBase.Format = If(Format = eDateTimePickerFormat.Long, DateTimePickerFormat.Long, DateTimePickerFormat.Short)
+                Format = _format
                 MyBase.Value = value
             End Set
         End Property

@@ -15,7 +15,9 @@ Namespace DevComponents.DotNetBar
         Public Property SelectedTabFont As Font
         Public Property TabLayoutType As eTabLayoutType
 
-        ''' <summary>The tab shown: its attached panel is selected.</summary>
+        Private _selected As Integer
+
+        ''' <summary>The tab shown: its attached panel is selected, once the tabs are there.</summary>
         Public Property SelectedTabIndex As Integer
             Get
                 For i As Integer = 0 To Tabs.Count - 1
@@ -24,9 +26,15 @@ Namespace DevComponents.DotNetBar
                 Return -1
             End Get
             Set(value As Integer)
-                If value >= 0 AndAlso value < Tabs.Count Then SelectedTab = CType(CType(Tabs(value), TabItem).AttachedControl, TabPage)
+                _selected = value
+                If value >= 0 AndAlso value < Tabs.Count Then SelectedTab = TryCast(CType(Tabs(value), TabItem).AttachedControl, TabPage)
             End Set
         End Property
+
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            SelectedTabIndex = _selected
+        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

@@ -47,19 +47,12 @@ Public Module Ui
         t.Start()
         ready.Wait()
         Dim started As Date = Date.Now
-        While Pending() > 0 AndAlso Date.Now - started < TimeSpan.FromSeconds(60)
+        ' The start has opened the data file once it names the job list beside it.
+        While Form1._FileJobList = "JobList.txt" AndAlso Date.Now - started < TimeSpan.FromSeconds(60)
             Thread.Sleep(50)
         End While
-        ' Waits for the rest of the start, which opens the chosen data file.
         Marshal.Invoke(New Action(Sub() Return))
     End Sub
-
-    ' Answers not used yet and answered dialogs still open.
-    Private Function Pending() As Integer
-        SyncLock Answers
-            Return Answers.Count + Answered.Count
-        End SyncLock
-    End Function
 
     ''' <summary>
     ''' Runs the step on the program's thread; each dialog that opens meanwhile gets the next answer.
