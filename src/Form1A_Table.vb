@@ -113,19 +113,15 @@ Partial Public Class Form1A_Table
         Dim fields() As String = {"Index", "Id", "Type", "DateStart", "DateEnd", "User", "OrderID", "Job", "xValue", "xTime", "xInfo1"}
         Dim flags() As Boolean = {Form1.PrintingFlag_Index, Form1.PrintingFlag_Id, Form1.PrintingFlag_Type, Form1.PrintingFlag_DateStart, Form1.PrintingFlag_DateEnd,
                                   Form1.PrintingFlag_MitarbeiterID, Form1.PrintingFlag_OrderID, Form1.PrintingFlag_Job, Form1.PrintingFlag_xValue1, Form1.PrintingFlag_xTime1, Form1.PrintingFlag_xInfo1}
-        Dim printed As New List(Of String)
         dgv1.AllowUserToAddRows = False
         dgv1.Rows.Clear()
         dgv1.Columns.Clear()
         For i As Integer = 0 To fields.Length - 1
-            If flags(i) Then
-                dgv1.Columns.Add(fields(i), DataGridViewX1.Columns(fields(i)).HeaderText)
-                printed.Add(fields(i))
-            End If
+            If flags(i) Then dgv1.Columns.Add(fields(i), DataGridViewX1.Columns(fields(i)).HeaderText)
         Next
-        If printed.Count > 0 Then
+        If dgv1.Columns.Count > 0 Then
             For Each drv As DataRowView In Form1.BindingSource1
-                dgv1.Rows.Add(printed.Select(Function(f) ParseValueDRV(drv, f)).ToArray())
+                dgv1.Rows.Add(dgv1.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) ParseValueDRV(drv, c.Name)).ToArray())
             Next
         End If
         DruckQuelleDGV = dgv1

@@ -72,15 +72,6 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        Public Property Enabled As Boolean
-            Get
-                Return Tool.Enabled
-            End Get
-            Set(value As Boolean)
-                Tool.Enabled = value
-            End Set
-        End Property
-
         Public Property Image As Image
             Get
                 Return Tool.Image
@@ -137,7 +128,6 @@ Namespace DevComponents.DotNetBar
 
     Public Class PopupOpenEventArgs
         Inherits EventArgs
-        Public Property Cancel As Boolean
     End Class
 
     Public Delegate Sub DotNetBarPopupEventHandler(sender As Object, e As PopupOpenEventArgs)
