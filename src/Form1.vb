@@ -140,9 +140,9 @@ Public Class Form1
             Exit Sub
         End If
 
-        ' ix > 0 requires a backslash after the first character. For "C:\Daten\job.xml" the result
-        ' is "C:\Daten"; a bare file name falls back to the startup folder.
-        Dim ix As Integer = LabelDataFile.Text.LastIndexOf("\"c)
+        ' ix > 0 requires a directory separator after the first character. For "C:\Daten\job.xml"
+        ' the result is "C:\Daten"; a bare file name falls back to the startup folder.
+        Dim ix As Integer = LabelDataFile.Text.LastIndexOf(Path.DirectorySeparatorChar)
         If ix > 0 Then
             _DataPath = LabelDataFile.Text.Substring(0, ix)
         Else
@@ -152,6 +152,9 @@ Public Class Form1
         ' example, "C:\Daten\job.xml" gives "C:\Daten\job.xml.job.txt".
         _FileJobList = LabelDataFile.Text & ".job.txt"
         ReadConfFile(_FileJobList)
+        ' The settings beside the data file are needed before the admin area opens: its password
+        ' and LogStartStop just below.
+        Form1A_Table.Konfiguration_Laden(LabelDataFile.Text & _INIList, Nothing)
 
         If LogStartStop = True Then
             Dim LOG As New Class_WriteBlock

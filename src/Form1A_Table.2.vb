@@ -36,7 +36,7 @@ Partial Public Class Form1A_Table
 
         ' This runs in Shown, not Load, because LabelDataFile is only filled in Load. The config
         ' path is that folder text followed by the INI file name.
-        Konfiguration_Laden(LabelDataFile.Text & Form1._INIList)
+        Konfiguration_Laden(LabelDataFile.Text & Form1._INIList, DataGridViewX1)
 
         'Namen
         With DGV_Namen

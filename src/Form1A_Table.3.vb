@@ -7,9 +7,10 @@ Partial Public Class Form1A_Table
 
     ''' <summary>
     ''' Each line is "KEY:rest" and is split at the first colon only. Lines with no colon, or with a
-    ''' colon in the first position, are ignored.
+    ''' colon in the first position, are ignored. COLUMN lines set the columns of myDGV; the read at
+    ''' the start passes no grid and leaves them to the admin area.
     ''' </summary>
-    Private Sub Konfiguration_Laden(ByVal dateiname As String)
+    Friend Shared Sub Konfiguration_Laden(ByVal dateiname As String, ByVal myDGV As DataGridView)
 
         Dim whichMetric As Int16
         Dim Value1 As String
@@ -38,6 +39,7 @@ Partial Public Class Form1A_Table
                     Value2 = Value2.Substring(whichMetric + 1)
                     Select Case Value1
                         Case "COLUMN"
+                            If myDGV Is Nothing Then Exit Select
                             Try
                                 ' COLUMN lines read "COLUMN: displayIndex : columnName : header :
                                 ' visible : width". Because of the split, a header text cannot
@@ -45,10 +47,10 @@ Partial Public Class Form1A_Table
                                 Dim myString() As String = Value2.Split(":"c)
                                 myString(0) = myString(0).Trim(" "c)
                                 myString(1) = myString(1).Trim(" "c)
-                                Me.DataGridViewX1.Columns(myString(1)).DisplayIndex = CInt(myString(0))
-                                Me.DataGridViewX1.Columns(myString(1)).HeaderText = myString(2).Trim(" "c)
-                                Me.DataGridViewX1.Columns(myString(1)).Visible = CType(myString(3), Boolean)
-                                Me.DataGridViewX1.Columns(myString(1)).Width = CType(myString(4), Integer)
+                                myDGV.Columns(myString(1)).DisplayIndex = CInt(myString(0))
+                                myDGV.Columns(myString(1)).HeaderText = myString(2).Trim(" "c)
+                                myDGV.Columns(myString(1)).Visible = CType(myString(3), Boolean)
+                                myDGV.Columns(myString(1)).Width = CType(myString(4), Integer)
                             Catch ex As Exception
                                 If Form1.Button_DebugMode.Checked = True Then
                                     MessageBox.Show(Value2 & Chr(13) & Chr(10) & ex.Message)
