@@ -33,7 +33,18 @@ Namespace DevComponents.DotNetBar
 
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
+            CreateHandles(Me)
             SelectedTabIndex = _selected
+        End Sub
+
+        ''' <summary>Makes the controls of all panels now, as the real control holds its panels as
+        ''' ordinary child controls: under Mono a grid made later, when its panel is first shown,
+        ''' rebinds and loses the settings of its columns.</summary>
+        Private Shared Sub CreateHandles(parent As Control)
+            For Each child As Control In parent.Controls
+                Dim handle As IntPtr = child.Handle
+                CreateHandles(child)
+            Next
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

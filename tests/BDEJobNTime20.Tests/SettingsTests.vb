@@ -9,6 +9,7 @@ Public Class SettingsTests
                     m.MetroTileItem2.RaiseClick()
                 End Sub,
                 InAdmin(Sub(t)
+                            t.DataGridViewX1.Columns("Job").Width = 222
                             t.ButtonItem_Settings.RaiseClick()
                             Assert.Equal("Info", t.DataGridViewX1.Columns("xInfo1").HeaderText)
                             Assert.False(t.DataGridViewX1.Columns("xInfo1").Visible)
@@ -33,7 +34,9 @@ Public Class SettingsTests
                 InAdmin(Sub(t)
                             Assert.True(Form1.PrintingFlag_Job)
                             Assert.Equal("pw1", Form1._GBAdminPassword)
-                            Assert.Equal("Info", t.DataGridViewX1.Columns("xInfo1").HeaderText)
+                            t.SuperTabControl1.SelectedTabIndex = 1
+                            Dim info = t.DataGridViewX1.Columns("xInfo1")
+                            Assert.Equal({"Info", "False", "222"}, {info.HeaderText, CStr(info.Visible), CStr(t.DataGridViewX1.Columns("Job").Width)})
                         End Sub))
         Finally
             File.Delete(ini)
