@@ -16,6 +16,10 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public Sub New()
             MyBase.Format = DateTimePickerFormat.Custom
             CustomFormat = " "
+            ' Under Mono the drop-down calendar keeps the focus while it sets the value, and picking
+            ' the day it already shows sets none: a day picked there ends the empty state.
+            Dim calendar = TryCast(GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(Me), MonthCalendar)
+            If calendar IsNot Nothing Then AddHandler calendar.DateSelected, Sub(sender, e) If _empty Then Me.Value = MyBase.Value
         End Sub
 
         Public Property BackgroundStyle As New ElementStyle
@@ -31,9 +35,16 @@ Namespace DevComponents.Editors.DateTimeAdv
             End Get
             Set(value As eDateTimePickerFormat)
                 _format = value
-                If Not _empty Then MyBase.Format = If(value = eDateTimePickerFormat.Long, DateTimePickerFormat.Long, DateTimePickerFormat.Short)
+                If Not _empty Then ShowPattern(If(value = eDateTimePickerFormat.Long, Globalization.DateTimeFormatInfo.CurrentInfo.LongDatePattern, Globalization.DateTimeFormatInfo.CurrentInfo.ShortDatePattern))
             End Set
         End Property
+
+        ''' <summary>Shows the value in this pattern, or nothing with " ". The format stays Custom: under
+        ''' Mono a change of Format makes the handle anew, and a focused field then takes no more keys.</summary>
+        Private Sub ShowPattern(pattern As String)
+            CustomFormat = pattern
+            Invalidate()
+        End Sub
 
         ''' <summary>Without an empty state the field starts with today's date.</summary>
         Public Property AllowEmptyState As Boolean
@@ -52,7 +63,6 @@ Namespace DevComponents.Editors.DateTimeAdv
             End Get
             Set(value As Date)
                 _empty = False
-                CustomFormat = Nothing
                 Format = _format
                 MyBase.Value = value
             End Set
@@ -65,8 +75,7 @@ Namespace DevComponents.Editors.DateTimeAdv
             Set(value As String)
                 If String.IsNullOrEmpty(value) AndAlso _allowEmpty Then
                     _empty = True
-                    MyBase.Format = DateTimePickerFormat.Custom
-                    CustomFormat = " "
+                    ShowPattern(" ")
                 ElseIf Not String.IsNullOrEmpty(value) Then
                     Me.Value = Date.Parse(value)
                 End If

@@ -136,6 +136,7 @@ Public Class AdminTests
                         t.ButtonItem9.RaiseClick()
                         Dim added As DataRow = Form1.DT1.Rows(Form1.DT1.Rows.Count - 1)
                         Assert.Equal({"T1", "TIME", "1003", "Start-Stop"}, {added("Id"), added("Type"), added("User"), added("Job")})
+                        Assert.Equal({Date.Today.AddHours(8), Date.Today.AddHours(12.5)}, {added("DateStart"), added("DateEnd")})
                         Assert.Equal(New TimeSpan(4, 30, 0), added("xTime"))
                         t.ButtonItem9.RaiseClick()
                         Main().BindingSource1.Position = Main().BindingSource1.Count - 1
@@ -155,9 +156,9 @@ Public Class AdminTests
                                                       f.ButtonX_Exit.PerformClick()
                                                   End Sub),
                     Use(Of Form3ZeitdatenAendern)(Sub(f)
-                                                      f.DateTimeInput1.Text = "03.12.2026"
+                                                      PickDate(f.DateTimeInput1, Date.Today)
                                                       f.MaskedTextBox1.Text = "08:00"
-                                                      f.DateTimeInput2.Text = "03.12.2026"
+                                                      PickDate(f.DateTimeInput2, Date.Today)
                                                       f.MaskedTextBox2.Text = "12:30"
                                                       f.ButtonX_Exit.PerformClick()
                                                   End Sub),

@@ -163,6 +163,24 @@ Public Module Ui
                                                      End Sub)}.Concat(inner).ToArray()
     End Function
 
+    ''' <summary>Picks the day in the drop-down calendar of a date input, as the user does: F4, then a click on the day.</summary>
+    Public Sub PickDate(input As DateTimePicker, day As Date)
+        Dim raise = Sub(c As Control, name As String, args As EventArgs) GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {args})
+        raise(input, "OnKeyDown", New KeyEventArgs(Keys.F4))
+        Dim calendar = CType(GetType(DateTimePicker).GetField("month_calendar", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(input), MonthCalendar)
+        For y As Integer = 0 To calendar.Height - 1 Step 4
+            For x As Integer = 0 To calendar.Width - 1 Step 4
+                Dim hit = calendar.HitTest(x, y)
+                If hit.HitArea = MonthCalendar.HitArea.Date AndAlso hit.Time.Date = day Then
+                    raise(calendar, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
+                    raise(calendar, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
+                    Return
+                End If
+            Next
+        Next
+        Throw New Exception("The calendar does not show " & day)
+    End Sub
+
     ''' <summary>Makes the staff member with this id the current one.</summary>
     Public Sub SelectStaff(id As String)
         Main().BindingSource_Name.Position = Main().BindingSource_Name.Find("NameId", id)
