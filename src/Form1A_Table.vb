@@ -102,12 +102,14 @@ Partial Public Class Form1A_Table
     'print
     Private Sub ButtonItem_Print_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem_Print.Click
         PreparePrintArtikel()
+        ' A preview before leaves its own controller on the document, which would print to the screen.
+        PrintDocument1.PrintController = New Drawing.Printing.StandardPrintController
         PrintDocument1.Print()
     End Sub
 
     ''' <summary>
-    ''' Fills dgv1 with the rows of the times table, in just the columns whose PrintingFlag is set,
-    ''' and makes it the landscape print source.
+    ''' Fills dgv1 with the rows of the times table, in just the columns whose PrintingFlag is set and
+    ''' with the values as the grid shows them, and makes it the landscape print source.
     ''' </summary>
     Private Sub PreparePrintArtikel()
         Dim fields() As String = {"Index", "Id", "Type", "DateStart", "DateEnd", "User", "OrderID", "Job", "xValue", "xTime", "xInfo1"}
@@ -121,7 +123,7 @@ Partial Public Class Form1A_Table
         Next
         If dgv1.Columns.Count > 0 Then
             For Each drv As DataRowView In Form1.BindingSource1
-                dgv1.Rows.Add(dgv1.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) ParseValueDRV(drv, c.Name)).ToArray())
+                dgv1.Rows.Add(dgv1.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) ComponentModel.TypeDescriptor.GetConverter(drv(c.Name)).ConvertToString(drv(c.Name))).ToArray())
             Next
         End If
         DruckQuelleDGV = dgv1
@@ -140,13 +142,18 @@ Partial Public Class Form1A_Table
     ''' the rest follow on the next pages.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim bounds As Rectangle = e.MarginBounds
-        Dim rowHeight As Integer = DruckQuelleDGV.Font.Height + 6
+        ' Under Mono text is placed in the units of the device whatever the page unit, so a page for
+        ' the printer, whose unit is the point, is drawn in points; in the default unit the text left
+        ' the cells and was cut away. The preview draws in its own unit.
+        If Not PrintDocument1.PrintController.IsPreview Then e.Graphics.PageUnit = GraphicsUnit.Point
+        Dim scale As Single = If(e.Graphics.PageUnit = GraphicsUnit.Point, 0.72F, 1.0F)
+        Dim bounds As Rectangle = Rectangle.Round(New RectangleF(e.MarginBounds.X * scale, e.MarginBounds.Y * scale, e.MarginBounds.Width * scale, e.MarginBounds.Height * scale))
+        Dim rowHeight As Integer = CInt(DruckQuelleDGV.Font.GetHeight(e.Graphics)) + 4
         Dim colWidth As Integer = bounds.Width \ Math.Max(1, DruckQuelleDGV.Columns.Count)
         Dim y As Integer = bounds.Top
         Using headerFont As New Font(DruckQuelleDGV.Font.FontFamily, 12, FontStyle.Bold)
             e.Graphics.DrawString(DruckHeader, headerFont, Brushes.Black, bounds.Left, y)
-            y += headerFont.Height + 10
+            y += CInt(headerFont.GetHeight(e.Graphics)) + 7
         End Using
         NewPage = True
         Do

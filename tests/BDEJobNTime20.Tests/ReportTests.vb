@@ -1,32 +1,44 @@
-Imports System.Drawing.Printing
-
 Public Class ReportTests
 
+    ''' <summary>The jobs the CUPS printer has had, done or not.</summary>
+    Private Shared Function PrinterJobs() As String()
+        Dim lpstat As Process = Process.Start(New ProcessStartInfo("lpstat", "-W all -o") With {.RedirectStandardOutput = True, .UseShellExecute = False})
+        Dim jobs As String() = lpstat.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        lpstat.WaitForExit()
+        Return jobs
+    End Function
+
     <Fact>
-    Public Sub PrintShowsJustTheFlaggedColumnsOfTheTimesTableLandscape()
-        Dim pages As Integer = 0
+    Public Sub PrintShowsJustTheFlaggedColumnsOfTheTimesTableLandscapeAndPrintsAfterAPreview()
+        Dim pages As Integer = 0, previewed As Integer = 0
+        Dim jobs As Integer = PrinterJobs().Length
         Form1.PrintingFlag_MitarbeiterID = True
         Form1.PrintingFlag_Job = True
+        Form1.PrintingFlag_xTime1 = True
         Try
             Run(Sub(m) m.MetroTileItem2.RaiseClick(),
                 InAdmin(Sub(t)
                             SelectStaff("1001")
                             t.ButtonX2.PerformClick()
                             AddHandler t.PrintDocument1.PrintPage, Sub(s, e) pages += 1
-                            t.PrintDocument1.PrintController = New PreviewPrintController
-                            t.ButtonItem_Print.RaiseClick()
-                            Assert.Equal({"User", "Job"}, t.dgv1.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.Name))
-                            Assert.Equal(Main().BindingSource1.Count, t.dgv1.Rows.Count)
-                            Assert.True(t.PrintDocument1.DefaultPageSettings.Landscape)
-                            Assert.Equal(1, pages)
                             t.ButtonItem_PrintPreview.RaiseClick()
+                            Assert.Equal({"User", "Job", "xTime"}, t.dgv1.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.Name))
+                            Assert.Equal(Main().BindingSource1.Count, t.dgv1.Rows.Count)
+                            Assert.Equal(CType(Main().BindingSource1(0), DataRowView)("xTime").ToString(), t.dgv1.Rows(0).Cells("xTime").Value)
+                            Assert.True(t.PrintDocument1.DefaultPageSettings.Landscape)
+                            previewed = pages
+                            pages = 0
+                            t.ButtonItem_Print.RaiseClick()
                         End Sub,
                         Use(Of PrintPreviewDialog)(Sub(p) p.Close())))
         Finally
             Form1.PrintingFlag_MitarbeiterID = False
             Form1.PrintingFlag_Job = False
+            Form1.PrintingFlag_xTime1 = False
         End Try
-        Assert.True(pages > 1)
+        Assert.True(previewed > 0)
+        Assert.Equal(previewed, pages)
+        Assert.Equal(jobs + 1, PrinterJobs().Length)
     End Sub
 
     <Fact>
