@@ -175,7 +175,7 @@ Public Class Form1
 
             _AESPassword = InputBox("Bitte Security Password für diese Datei eingeben:", "Open AES Security File")
             ' Both files are decrypted into this same temp file in turn. Each table must be read
-            ' before the next decrypt overwrites the file.
+            ' before the next decrypt overwrites the file; once read, the plain text is deleted.
             _tmpFile = System.IO.Path.GetTempPath & "jobntime.tmp"
 
 
@@ -190,6 +190,7 @@ Public Class Form1
                 End If
                 ' ReadXml needs the columns added in Form1_Load; Load always runs before Shown.
                 DS1.Tables.Item(_DataTable1).ReadXml(_tmpFile)
+                System.IO.File.Delete(_tmpFile)
                 ' BindingSource1 is sorted by DateStart, so Current becomes the record with the
                 ' latest start. BT_TaetigkeitFertig_Click works on that record.
                 BindingSource1.MoveLast()
@@ -201,6 +202,7 @@ Public Class Form1
                     Return False
                 End If
                 DS1.Tables.Item(_DataTableName).ReadXml(_tmpFile)
+                System.IO.File.Delete(_tmpFile)
             End If
 
             Return True

@@ -100,6 +100,7 @@ Partial Public Class Form1A_Table
             End With
 
         End If
+        frm.Dispose()
 
     End Sub
 
@@ -122,11 +123,21 @@ Partial Public Class Form1A_Table
         ''show the version from the row
         frm.CheckBoxX_IdLocked.Checked = True 'but locked
         frm.Text = myHeader
+        ' The edit begins here, so that closing the dialog without OK Exit can discard it.
+        TryCast(Form1.BindingSource_Name.Current, System.ComponentModel.IEditableObject)?.BeginEdit()
         frm.ShowDialog()
 
-        ' The edit is committed no matter how the dialog was closed, because no DialogResult is
-        ' checked here.
-        Form1.BindingSource_Name.EndEdit()
+        ' Only OK Exit commits the edit; closing the dialog otherwise discards it. The boxes are
+        ' unbound before the dialog is disposed, so no binding stays on the shared source.
+        If frm.DialogResult = DialogResult.OK Then
+            Form1.BindingSource_Name.EndEdit()
+        Else
+            Form1.BindingSource_Name.CancelEdit()
+        End If
+        For Each box As Control In {frm.TB_Id, frm.TB_Name1, frm.TB_RFID, frm.TB_PictureFile, frm.TB_Message1}
+            box.DataBindings.Clear()
+        Next
+        frm.Dispose()
 
     End Sub
 
@@ -156,6 +167,7 @@ Partial Public Class Form1A_Table
                 .Document = PrintDocument1
                 .WindowState = FormWindowState.Maximized
                 .ShowDialog()
+                .Dispose()
             End With
         End With
 

@@ -31,90 +31,95 @@ Partial Public Class Form1A_Table
                 Exit Sub
             End Try
 
-            While x.Peek() > -1
-                Value2 = x.ReadLine()
-                whichMetric = Value2.IndexOf(":")
-                If whichMetric > 0 Then
-                    Value1 = Value2.Substring(0, whichMetric)
-                    Value2 = Value2.Substring(whichMetric + 1)
-                    Select Case Value1
-                        Case "COLUMN"
-                            If myDGV Is Nothing Then Exit Select
-                            Try
-                                ' COLUMN lines read "COLUMN: displayIndex : columnName : header :
-                                ' visible : width". Because of the split, a header text cannot
-                                ' contain a colon. An error here only skips that one line.
-                                Dim myString() As String = Value2.Split(":"c)
-                                myString(0) = myString(0).Trim(" "c)
-                                myString(1) = myString(1).Trim(" "c)
-                                myDGV.Columns(myString(1)).DisplayIndex = CInt(myString(0))
-                                myDGV.Columns(myString(1)).HeaderText = myString(2).Trim(" "c)
-                                myDGV.Columns(myString(1)).Visible = CType(myString(3), Boolean)
-                                myDGV.Columns(myString(1)).Width = CType(myString(4), Integer)
-                            Catch ex As Exception
-                                If Form1.Button_DebugMode.Checked = True Then
-                                    MessageBox.Show(Value2 & Chr(13) & Chr(10) & ex.Message)
-                                End If
-                            End Try
-                        Case "PrintIndex"
-                            ' Wert
-                            Form1.PrintingFlag_Index = Boolean.Parse(Value2.Trim(" "c))
+            ' The file is closed also when a line cannot be read, e.g. a flag that is not True or
+            ' False.
+            Try
+                While x.Peek() > -1
+                    Value2 = x.ReadLine()
+                    whichMetric = Value2.IndexOf(":")
+                    If whichMetric > 0 Then
+                        Value1 = Value2.Substring(0, whichMetric)
+                        Value2 = Value2.Substring(whichMetric + 1)
+                        Select Case Value1
+                            Case "COLUMN"
+                                If myDGV Is Nothing Then Exit Select
+                                Try
+                                    ' COLUMN lines read "COLUMN: displayIndex : columnName : header :
+                                    ' visible : width". Because of the split, a header text cannot
+                                    ' contain a colon. An error here only skips that one line.
+                                    Dim myString() As String = Value2.Split(":"c)
+                                    myString(0) = myString(0).Trim(" "c)
+                                    myString(1) = myString(1).Trim(" "c)
+                                    myDGV.Columns(myString(1)).DisplayIndex = CInt(myString(0))
+                                    myDGV.Columns(myString(1)).HeaderText = myString(2).Trim(" "c)
+                                    myDGV.Columns(myString(1)).Visible = CType(myString(3), Boolean)
+                                    myDGV.Columns(myString(1)).Width = CType(myString(4), Integer)
+                                Catch ex As Exception
+                                    If Form1.Button_DebugMode.Checked = True Then
+                                        MessageBox.Show(Value2 & Chr(13) & Chr(10) & ex.Message)
+                                    End If
+                                End Try
+                            Case "PrintIndex"
+                                ' Wert
+                                Form1.PrintingFlag_Index = Boolean.Parse(Value2.Trim(" "c))
 
-                        Case "PrintId"
-                            ' Wert
-                            Form1.PrintingFlag_Id = Boolean.Parse(Value2.Trim(" "c))
+                            Case "PrintId"
+                                ' Wert
+                                Form1.PrintingFlag_Id = Boolean.Parse(Value2.Trim(" "c))
 
-                        Case "PrintType"
-                            ' Wert
-                            Form1.PrintingFlag_Type = Boolean.Parse(Value2.Trim(" "c))
+                            Case "PrintType"
+                                ' Wert
+                                Form1.PrintingFlag_Type = Boolean.Parse(Value2.Trim(" "c))
 
-                        Case "PrintDateStart"
-                            ' Wert
-                            Form1.PrintingFlag_DateStart = Boolean.Parse(Value2.Trim(" "c))
+                            Case "PrintDateStart"
+                                ' Wert
+                                Form1.PrintingFlag_DateStart = Boolean.Parse(Value2.Trim(" "c))
 
-                        Case "PrintDateEnd"
-                            ' Wert
-                            Form1.PrintingFlag_DateEnd = Boolean.Parse(Value2.Trim(" "c))
+                            Case "PrintDateEnd"
+                                ' Wert
+                                Form1.PrintingFlag_DateEnd = Boolean.Parse(Value2.Trim(" "c))
 
-                        Case "PrintPersID"
-                            ' Wert
-                            Form1.PrintingFlag_MitarbeiterID = Boolean.Parse(Value2.Trim(" "c))
+                            Case "PrintPersID"
+                                ' Wert
+                                Form1.PrintingFlag_MitarbeiterID = Boolean.Parse(Value2.Trim(" "c))
 
-                        Case "PrintOrderID"
-                            ' Wert
-                            Form1.PrintingFlag_OrderID = Boolean.Parse(Value2.Trim(" "c))
+                            Case "PrintOrderID"
+                                ' Wert
+                                Form1.PrintingFlag_OrderID = Boolean.Parse(Value2.Trim(" "c))
 
-                        Case "PrintJob"
-                            ' Wert
-                            Form1.PrintingFlag_Job = Boolean.Parse(Value2.Trim(" "c))
+                            Case "PrintJob"
+                                ' Wert
+                                Form1.PrintingFlag_Job = Boolean.Parse(Value2.Trim(" "c))
 
-                        Case "PrintxValue1"
-                            ' Wert
-                            Form1.PrintingFlag_xValue1 = Boolean.Parse(Value2.Trim(" "c))
+                            Case "PrintxValue1"
+                                ' Wert
+                                Form1.PrintingFlag_xValue1 = Boolean.Parse(Value2.Trim(" "c))
 
-                        Case "PrintxTime1"
-                            ' Wert
-                            Form1.PrintingFlag_xTime1 = Boolean.Parse(Value2.Trim(" "c))
+                            Case "PrintxTime1"
+                                ' Wert
+                                Form1.PrintingFlag_xTime1 = Boolean.Parse(Value2.Trim(" "c))
 
-                        Case "PrintxInfo1"
-                            ' Wert
-                            Form1.PrintingFlag_xInfo1 = Boolean.Parse(Value2.Trim(" "c))
+                            Case "PrintxInfo1"
+                                ' Wert
+                                Form1.PrintingFlag_xInfo1 = Boolean.Parse(Value2.Trim(" "c))
 
-                        Case "LogStartStop"
-                            ' Wert
-                            Form1.LogStartStop = Boolean.Parse(Value2.Trim(" "c))
+                            Case "LogStartStop"
+                                ' Wert
+                                Form1.LogStartStop = Boolean.Parse(Value2.Trim(" "c))
 
-                        Case "Administration"
-                            ' Wert
-                            Form1._GBAdminPassword = AE_Secure.SimpleStringDecode(Value2.Trim(" "c))
+                            Case "Administration"
+                                ' Wert
+                                Form1._GBAdminPassword = AE_Secure.SimpleStringDecode(Value2.Trim(" "c))
 
-                    End Select
+                        End Select
+                    End If
+                End While
+                If Form1.Button_DebugMode.Checked = True Then
+                    MessageBox.Show("Konfiguration geladen")
                 End If
-            End While
-            If Form1.Button_DebugMode.Checked = True Then
-                MessageBox.Show("Konfiguration geladen")
-            End If
-            x.Close()
+            Finally
+                x.Close()
+            End Try
         End If
     End Sub
 
@@ -181,7 +186,9 @@ Partial Public Class Form1A_Table
         LB_CurrentNameI.Text = ParseValueDRV(zs, "Name1")
         ' Person laden
         Try
-            ' A missing or unreadable picture path shows no image.
+            ' A missing or unreadable picture path shows no image. The one shown before is
+            ' released.
+            If Me.pictureBox1.Image IsNot Nothing Then Me.pictureBox1.Image.Dispose()
             Me.pictureBox1.Image = Image.FromFile(ParseValueDRV(zs, "Picture1"))
         Catch ex As Exception
             Me.pictureBox1.Image = Nothing
@@ -353,6 +360,7 @@ Partial Public Class Form1A_Table
             drv.EndEdit()
 
         End If
+        f3.Dispose()
     End Sub
 
     Private Sub ButtonItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem6.Click
@@ -413,6 +421,7 @@ Partial Public Class Form1A_Table
 
             drv.EndEdit()
         End If
+        f3.Dispose()
     End Sub
 
 #End Region
@@ -451,6 +460,7 @@ Partial Public Class Form1A_Table
         ' bilder laden
         For Each row As DataGridViewRow In Me.DGV_Namen.Rows
             Try
+                If row.Cells("ColumnImage1").Value IsNot Nothing Then CType(row.Cells("ColumnImage1").Value, Image).Dispose()
                 Dim pic As String = CType(row.Cells("ColumnPictureLabel").Value, String)
                 Dim myBild As Image = Image.FromFile(pic)
                 row.Cells("ColumnImage1").Value = myBild

@@ -73,6 +73,7 @@ Public Class Form2_PData
             Call Module1.BuildListFromList2Combobox(Form1._GBListeJobList, Me.CB_Joblist)
 
         End If
+        x.Dispose()
 
     End Sub
 End Class

@@ -56,6 +56,7 @@ Public Class Form3Stammdaten
 
             End Try
             Try
+                If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
                 PictureBox1.Image = Image.FromFile(TB_PictureFile.Text)
             Catch ex As Exception
                 PictureBox1.Image = Nothing
@@ -84,6 +85,8 @@ Public Class Form3Stammdaten
     ''' </summary>
     Private Sub TB_PictureFile_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_PictureFile.TextChanged
         Try
+            ' The picture shown before is released, so its file is not kept open.
+            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
             PictureBox1.Image = Image.FromFile(TB_PictureFile.Text)
         Catch ex As Exception
             PictureBox1.Image = Nothing

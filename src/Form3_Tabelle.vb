@@ -59,12 +59,13 @@ Public Class Form3_Tabelle
             rowView_Source.Item("DateStart"), String)
 
             ' Marks are cleared while the view is still limited to the marked rows, so only those
-            ' rows are touched.
+            ' rows are touched, and only once.
             If Form1._MarkerFilter = True Then
                 For Each R As DataRowView In BindingSource1
                     R("Mark1Intern") = DBNull.Value
                 Next
                 BindingSource1.EndEdit()
+                Form1._MarkerFilter = False
             End If
 
             BindingSource1.RemoveFilter()
@@ -309,6 +310,7 @@ Public Class Form3_Tabelle
 
 
         End If
+        frmBox.Dispose()
 
     End Sub
 

@@ -39,6 +39,7 @@ Public Class Form_Add_Wg
         If frmInputBox.DialogResult = Windows.Forms.DialogResult.OK Then
             ListBox1.Items.Add(frmInputBox.TextBoxX1.Text)
         End If
+        frmInputBox.Dispose()
         LabelItem_Count.Text = ListBox1.Items.Count.ToString()
 
     End Sub
@@ -53,12 +54,14 @@ Public Class Form_Add_Wg
             strSelectedItem = ListBox1.SelectedItem  'Auslesen des Influencing Factor
             If String.IsNullOrEmpty(strSelectedItem) Then
                 MessageBox.Show("Bitte gewünschten Eintrag markieren!", sender.Text)
+                frmInputBox.Dispose()
                 Exit Sub
             Else
                 frmInputBox.TextBoxX1.Text = strSelectedItem 'Vorbelegung der Texbox im Input Dialog
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Edit Fail")
+            frmInputBox.Dispose()
             Exit Sub
         End Try
 
@@ -76,6 +79,7 @@ Public Class Form_Add_Wg
             ListBox1.Items.Add(frmInputBox.TextBoxX1.Text)
 
         End If
+        frmInputBox.Dispose()
 
     End Sub
 

@@ -82,11 +82,11 @@ Public Class Form_Open
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
         Dim DialogResult2 = MessageBox.Show("Wirklich löeschen? Sind Sie sicher?", "CLR LIST", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If DialogResult2 = Windows.Forms.DialogResult.Yes Then
-            ' Clearing affects only the list on screen. The recent-files file is rewritten at the
-            ' next Update_RecentFiles call.
+            ' Clearing empties the list on screen and deletes the recent-files file; the preset file
+            ' stays.
             Me.ListBox1.Items.Clear()
             Try
-                File.Delete(PreOpenFile)
+                File.Delete(Form1.RecentFiles_Filename)
             Catch ex As Exception
             End Try
         End If
@@ -133,14 +133,14 @@ Public Class Form_Open
         For i As Integer = 0 To Form1.RecentFiles_MaxConst - 1 Step 1
             Try
                 ' Indexes past the list's end throw, the error is swallowed, and those slots stay
-                ' Nothing.
+                ' Nothing; they are not written, nor are empty entries.
                 myItems(i) = lb1.Items(i)
             Catch ex As Exception
             End Try
 
         Next
         Try
-            File.WriteAllLines(Form1.RecentFiles_Filename, myItems)
+            File.WriteAllLines(Form1.RecentFiles_Filename, myItems.Where(Function(item) Not String.IsNullOrEmpty(item)))
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Write Recent File List:", MessageBoxButtons.OK)
         End Try

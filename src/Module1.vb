@@ -20,18 +20,17 @@ Module Module1
             Dim tempfolder As String = System.IO.Path.GetTempPath
             Dim tempFileName As String = tempfolder & "\" & "jobntime" & ".tmp"
             ' Plaintext goes to a temp file first, and EncryptFile writes the result to the real
-            ' data path. verbose is False here, so no message box is shown for the temp file.
-            SaveFile2XML(Form1.DS1, Form1._DataTable1, tempFileName, False)
+            ' data path only when the temp file was written. verbose is False here, so no message
+            ' box is shown for the temp file.
             'Verschlüsselung
-            If AE_Secure.EncryptFile(tempFileName, Form1.LabelDataFile.Text, Form1.KeyAddon & Form1._AESPassword, 4096) Then
+            If SaveFile2XML(Form1.DS1, Form1._DataTable1, tempFileName, False) AndAlso AE_Secure.EncryptFile(tempFileName, Form1.LabelDataFile.Text, Form1.KeyAddon & Form1._AESPassword, 4096) Then
                 ' The temp file is deleted only when EncryptFile returns True.
                 System.IO.File.Delete(tempFileName)
             End If
             ' The same temp path is reused for the user list. FileMode.Create in SaveFile2XML
             ' overwrites whatever is still there.
-            SaveFile2XML(Form1.DS1, Form1._DataTableName, tempFileName, False)
             'Verschlüsselung
-            If AE_Secure.EncryptFile(tempFileName, Form1.LabelDataFile.Text & Form1._USERList, Form1.KeyAddon & Form1._AESPassword, 4096) Then
+            If SaveFile2XML(Form1.DS1, Form1._DataTableName, tempFileName, False) AndAlso AE_Secure.EncryptFile(tempFileName, Form1.LabelDataFile.Text & Form1._USERList, Form1.KeyAddon & Form1._AESPassword, 4096) Then
                 System.IO.File.Delete(tempFileName)
             End If
         Else
@@ -135,9 +134,10 @@ Module Module1
 
     ''' <summary>
     ''' Writes one table as Windows-1252 XML, headed by a comment with the form title and version.
-    ''' An existing file is truncated. Errors are shown only when verbose is set.
+    ''' An existing file is truncated. Errors are shown only when verbose is set; the result tells
+    ''' whether the file was written.
     ''' </summary>
-    Public Sub SaveFile2XML(ByVal myDS As DataSet, ByVal myTable As String, filename As String, verbose As Boolean)
+    Public Function SaveFile2XML(ByVal myDS As DataSet, ByVal myTable As String, filename As String, verbose As Boolean) As Boolean
         'myTable ist der Tabellenname der uebergeordneten Tabelle fuer die Main
         Dim xComment As String = "Created with  "
 
@@ -159,8 +159,10 @@ Module Module1
             If verbose Then MessageBox.Show(Class1.t_Datengespeichert & filename, Form1.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             If verbose Then MessageBox.Show(ex.Message(), "Write Error! ", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
 
     Public Sub SaveFile2XLS(xTrennzeichen As Char, myDGVx As DataGridView)
         Dim xZeichen As Char = xTrennzeichen
@@ -183,19 +185,23 @@ Module Module1
         Form1.Cursor = Cursors.WaitCursor
         Dim yOutputFile As New StreamWriter(fileName, False, System.Text.Encoding.GetEncoding(1252))
         ' Only visible cells are written, in grid row order, with no header line and no quoting.
-        For Each row As DataGridViewRow In myDGVx.Rows
-            For Each col As DataGridViewCell In row.Cells
-                If col.Visible = True Then
-                    zeile &= col.Value.ToString & xZeichen
-                End If
+        ' An empty cell is written as an empty field.
+        Try
+            For Each row As DataGridViewRow In myDGVx.Rows
+                For Each col As DataGridViewCell In row.Cells
+                    If col.Visible = True Then
+                        zeile &= System.Convert.ToString(col.Value) & xZeichen
+                    End If
+                Next
+                zeile = zeile.TrimEnd(xZeichen)
+                yOutputFile.WriteLine(zeile)
+                zeile = ""
             Next
-            zeile = zeile.TrimEnd(xZeichen)
-            yOutputFile.WriteLine(zeile)
-            zeile = ""
-        Next
-        yOutputFile.Close()
+        Finally
+            yOutputFile.Close()
 
-        Form1.Cursor = Cursors.Default
+            Form1.Cursor = Cursors.Default
+        End Try
         MessageBox.Show(Class1.t_SaveXLS & vbCrLf & fileName, Form1.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
         yOutputFile.Close()
     End Sub

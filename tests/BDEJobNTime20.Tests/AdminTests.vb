@@ -32,6 +32,8 @@ Public Class AdminTests
                         SelectStaff("2001")
                         t.BT_MitarbeiterEdit.RaiseClick()
                         Assert.Equal("Neu Name", added("Name1"))
+                        t.BT_MitarbeiterEdit.RaiseClick()
+                        Assert.Equal("Neu Name", added("Name1"))
                         Dim demoMax As Integer = Form1.Demo_Max
                         Form1.Demo_Max = Form1.DT_Names.Rows.Count
                         t.ButtonItem2.RaiseClick()
@@ -56,8 +58,12 @@ Public Class AdminTests
                                                 f.TB_Name1.Text = "Neu Name"
                                                 f.ButtonX_Exit.PerformClick()
                                             End Sub),
+                    Use(Of Form3Stammdaten)(Sub(f)
+                                                f.TB_Name1.Text = "Verworfen"
+                                                f.Close()
+                                            End Sub),
                     Press(DialogResult.OK), Press(DialogResult.Yes)))
-        Assert.Contains("Limit Demoversion", Seen(5))
+        Assert.Contains("Limit Demoversion", Seen(6))
         Assert.Equal(names, Form1.DT_Names.Rows.Count)
     End Sub
 

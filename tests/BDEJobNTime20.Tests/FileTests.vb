@@ -18,12 +18,14 @@ Public Class FileTests
                               End Sub),
             Press(DialogResult.Yes), Choose(neu))
         Assert.Equal(neu, File.ReadAllLines(Form1.RecentFiles_Filename)(0))
+        Assert.DoesNotContain("", File.ReadAllLines(Form1.RecentFiles_Filename))
     End Sub
 
     <Fact>
     Public Sub OpenDialogOpensTheMarkedFileAndClearsTheList()
         Dim existing As String = TempFile(".xml"), before As String = Nothing
         File.WriteAllText(existing, "")
+        File.WriteAllText("PreOpen.TXT", "")
         Run(Sub(m)
                 before = m.LabelDataFile.Text
                 Call New Form_Open().ShowDialog()
@@ -43,6 +45,9 @@ Public Class FileTests
                                   f.Close()
                               End Sub),
             Press(DialogResult.Yes))
+        Assert.False(File.Exists(Form1.RecentFiles_Filename))
+        Assert.True(File.Exists("PreOpen.TXT"))
+        File.Delete("PreOpen.TXT")
     End Sub
 
     <Fact>

@@ -71,6 +71,15 @@ Public Class SettingsTests
             Run(Sub(m) Assert.True(CBool(openFile.Invoke(m, Nothing))), Type("geheim"))
             Assert.Equal(2 * current, Form1.DT1.Select().Length)
             Assert.Equal(2 * staff, Form1.DT_Names.Select().Length)
+            Dim temp As String = Path.GetTempPath() & "jobntime.tmp"
+            Assert.False(File.Exists(temp))
+            ' A temp file that cannot be written is not encrypted into the data file.
+            File.WriteAllText(temp, "alt")
+            Using held As New FileStream(temp, FileMode.Open, FileAccess.Read, FileShare.Read)
+                Run(Sub(m) Do_Speichern(False))
+            End Using
+            File.Delete(temp)
+            Assert.Equal(encrypted, File.ReadAllBytes(data))
         Finally
             Run(Sub(m)
                     While Form1.DT1.Rows.Count > rows
