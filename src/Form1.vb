@@ -112,22 +112,22 @@ Public Class Form1
 
     Private Sub Form1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
 
-        Dim ABC As New Form_User
-        ABC.ShowDialog()
+        Dim frmUser As New Form_User
+        frmUser.ShowDialog()
         ' Cancelling the login dialog ends the program before any data is loaded, so the save on
         ' close is switched off.
-        If ABC.DialogResult <> DialogResult.OK Then
-            MessageBox.Show("Ciao", ABC.Text)
+        If frmUser.DialogResult <> DialogResult.OK Then
+            MessageBox.Show("Ciao", frmUser.Text)
             _SAVEONEXIT = False
             Me.Close()
             Exit Sub
         End If
 
 
-        Dim ABCD As New Form_Open
-        ABCD.ShowDialog()
-        If ABCD.DialogResult <> DialogResult.OK Then
-            MessageBox.Show("Ciao", ABCD.Text)
+        Dim frmOpen As New Form_Open
+        frmOpen.ShowDialog()
+        If frmOpen.DialogResult <> DialogResult.OK Then
+            MessageBox.Show("Ciao", frmOpen.Text)
             _SAVEONEXIT = False
             Me.Close()
             Exit Sub
@@ -261,20 +261,20 @@ Public Class Form1
     End Sub
 
     Private Sub JobList_Edit(ByVal myHeader As String)
-        Dim IX As New Form_Add_Wg
-        IX.Text = myHeader
-        IX.Bar1.Visible = True
+        Dim frmJobList As New Form_Add_Wg
+        frmJobList.Text = myHeader
+        frmJobList.Bar1.Visible = True
 
         Dim i As String
         For Each i In _GBListeJobList
-            IX.ListBox1.Items.Add(i)
+            frmJobList.ListBox1.Items.Add(i)
         Next
-        IX.ShowDialog()
-        If IX.DialogResult = DialogResult.OK Then
+        frmJobList.ShowDialog()
+        If frmJobList.DialogResult = DialogResult.OK Then
             ' The shared list is replaced only on OK. Cancelling keeps the old entries and writes
             ' nothing.
             _GBListeJobList.Clear()
-            For Each i In IX.ListBox1.Items
+            For Each i In frmJobList.ListBox1.Items
                 _GBListeJobList.Add(i)
             Next
             ' This writes to the per-data-file path set in Form1_Shown.
@@ -293,8 +293,8 @@ Public Class Form1
     End Sub
 
     Private Sub ButtonItem_Info_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_Info.Click
-        Dim ABC As New FormAbout
-        ABC.ShowDialog()
+        Dim frmAbout As New FormAbout
+        frmAbout.ShowDialog()
     End Sub
 
     Private Sub BT_Taetigkeit_Click(sender As System.Object, e As System.EventArgs) Handles BT_Taetigkeit.Click
@@ -327,10 +327,10 @@ Public Class Form1
             End If
         End If
 
-        Dim CX As New Form2_PData
-        CX.Text = BT_TaetigkeitFertig.Text
-        CX.StartWithDetails()
-        If CX.DialogResult = DialogResult.OK Then
+        Dim frmPData As New Form2_PData
+        frmPData.Text = BT_TaetigkeitFertig.Text
+        frmPData.StartWithDetails()
+        If frmPData.DialogResult = DialogResult.OK Then
 
             Dim myTimeSpan As System.TimeSpan
             Dim myEndTime As DateTime = DateTime.Now

@@ -1,7 +1,7 @@
 Partial Public Class Form1A_Table
     Inherits System.Windows.Forms.Form
 
-    Private Sub ButtonItem3_Click_1(sender As Object, e As EventArgs) Handles ButtonItem3.Click
+    Private Sub ButtonItem3_Click(sender As Object, e As EventArgs) Handles ButtonItem3.Click
 
         Dim tmp As String
 

@@ -105,7 +105,7 @@ Partial Public Class Form1A_Table
     End Sub
 
     'edit Mitarbeiter
-    Private Sub ButtonItem3_Click(sender As System.Object, e As System.EventArgs) Handles BT_MitarbeiterEdit.Click
+    Private Sub BT_MitarbeiterEdit_Click(sender As System.Object, e As System.EventArgs) Handles BT_MitarbeiterEdit.Click
         Mitarbeiter_Edit(BT_MitarbeiterEdit.Text)
     End Sub
     Private Sub Mitarbeiter_Edit(myHeader As String)

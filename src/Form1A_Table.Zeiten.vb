@@ -12,7 +12,7 @@ Partial Public Class Form1A_Table
     ''' </summary>
     Friend Shared Sub Konfiguration_Laden(ByVal dateiname As String, ByVal myDGV As DataGridView)
 
-        Dim whichMetric As Int16
+        Dim colonIndex As Int16
         Dim Value1 As String
         Dim Value2 As String
         Dim x As StreamReader
@@ -36,10 +36,10 @@ Partial Public Class Form1A_Table
             Try
                 While x.Peek() > -1
                     Value2 = x.ReadLine()
-                    whichMetric = Value2.IndexOf(":")
-                    If whichMetric > 0 Then
-                        Value1 = Value2.Substring(0, whichMetric)
-                        Value2 = Value2.Substring(whichMetric + 1)
+                    colonIndex = Value2.IndexOf(":")
+                    If colonIndex > 0 Then
+                        Value1 = Value2.Substring(0, colonIndex)
+                        Value2 = Value2.Substring(colonIndex + 1)
                         Select Case Value1
                             Case "COLUMN"
                                 If myDGV Is Nothing Then Exit Select
@@ -124,7 +124,7 @@ Partial Public Class Form1A_Table
     End Sub
 
 
-    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem8.Click
+    Private Sub ButtonItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem8.Click
         ReadMitarbeiterValues()
         Call CalcZeiten()
         SuperTabControl1.SelectedTabIndex = 1
@@ -433,7 +433,7 @@ Partial Public Class Form1A_Table
         ButtonItem_ReadOnly.Checked = DataGridViewX1.ReadOnly
     End Sub
 
-    Private Sub ButtonItem_ReadOnly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_ReadOnly.CheckedChanged
+    Private Sub ButtonItem_ReadOnly_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_ReadOnly.CheckedChanged
         DataGridViewX1.ReadOnly = ButtonItem_ReadOnly.Checked
     End Sub
 
@@ -479,7 +479,7 @@ Partial Public Class Form1A_Table
 #Region "LoadMitarbeiterAuswahl1"
 
 
-    Private Sub ButtonX1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
+    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
         ReadMitarbeiterValues()
         Call CalcZeiten()
         SuperTabControl1.SelectedTabIndex = 1

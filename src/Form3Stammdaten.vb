@@ -9,7 +9,7 @@ Public Class Form3Stammdaten
         BindingNavigatorEx1.BindingSource = Form1.BindingSource_Name
     End Sub
 
-    Private Sub TextBoxPN_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TB_Id.KeyPress
+    Private Sub TB_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TB_Id.KeyPress
         ' Digits are enforced only while adding a record. Control characters pass so Backspace
         ' still works.
         If AddFlag Then

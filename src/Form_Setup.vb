@@ -5,7 +5,7 @@ Public Class Form_Setup
 
     Dim myPW As String = "<DEFAULT_PASSWORD>"
 
-    Private Sub Form_BDEDataSetup_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+    Private Sub Form_Setup_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         TabItem1.Text = Class1.t_Tabelle
         LabelX_Note1.Text = "* Änderungen erfordern Neustart der Software!"
 
@@ -25,7 +25,7 @@ Public Class Form_Setup
 
     End Sub
 
-    Private Sub Form_BDEDataSetup_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub Form_Setup_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         Dim dgvColumnSpaltenName As DataGridViewColumn
         For Each dgvColumnSpaltenName In myDGV.Columns
             ' Rows are added in column collection order, not display order.
@@ -52,7 +52,7 @@ Public Class Form_Setup
 
     End Sub
 
-    Private Sub Form_BDEDataSetup_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Form_Setup_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Commits a cell that is still being edited when the form closes.
         dgvKonfig.EndEdit()
     End Sub

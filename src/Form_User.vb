@@ -25,7 +25,7 @@ Public Class Form_User
       Form1.PanelDemo.Visible = pDemoVisible
    End Sub
 
-   Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles ButtonX1.Click
+   Private Sub ButtonX1_Click(sender As System.Object, e As System.EventArgs) Handles ButtonX1.Click
       Form1.TextBoxUser.Text = Me.TextBoxUser.Text
       Form1.TextBoxPassword.Text = Me.TextBoxX_Password.Text
       Me.DialogResult = System.Windows.Forms.DialogResult.OK
@@ -40,7 +40,7 @@ Public Class Form_User
       End If
    End Sub
 
-   Private Sub TextBoxX1_Leave(sender As Object, e As System.EventArgs) Handles TextBoxUser.Leave
+   Private Sub TextBoxUser_Leave(sender As Object, e As System.EventArgs) Handles TextBoxUser.Leave
       If String.IsNullOrEmpty(TextBoxUser.Text) Then
          Me.TextBoxUser.BackColor = Color.Red
          MessageBox.Show("Bitte einen Usernamen eingeben!", "User Name", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -49,7 +49,7 @@ Public Class Form_User
       End If
    End Sub
 
-   Private Sub TextBoxX1_TextChanged(sender As Object, e As System.EventArgs) Handles TextBoxUser.TextChanged
+   Private Sub TextBoxUser_TextChanged(sender As Object, e As System.EventArgs) Handles TextBoxUser.TextChanged
       Dim t_user As String
       Dim t_Boolean As Boolean
       t_user = Me.TextBoxUser.Text.ToLower
