@@ -62,8 +62,8 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Text = Class1.t_SWHeader & " " & "DE " & Class1.t_version
-        Label_Version.Text = "DE " & Class1.t_version
+        Text = Class_Texte.t_SWHeader & " " & "DE " & Class_Texte.t_version
+        Label_Version.Text = "DE " & Class_Texte.t_version
         BT_User.Text = "Benutzer"
         LB_User1.Text = "Benutzer"
         ButtonItem13.Text = "Jobliste / Tätigkeiten bearbeiten"

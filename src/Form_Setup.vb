@@ -6,7 +6,7 @@ Public Class Form_Setup
     Dim myPW As String = "<DEFAULT_PASSWORD>"
 
     Private Sub Form_Setup_Load(sender As Object, e As System.EventArgs) Handles Me.Load
-        TabItem1.Text = Class1.t_Tabelle
+        TabItem1.Text = Class_Texte.t_Tabelle
         LabelX_Note1.Text = "* Änderungen erfordern Neustart der Software!"
 
         ' myDGV must be set before the form loads. A missing column name makes these lookups fail.

@@ -141,7 +141,7 @@ Module Module1
         'myTable ist der Tabellenname der uebergeordneten Tabelle fuer die Main
         Dim xComment As String = "Created with  "
 
-        xComment &= Form1.Text & " " & Class1.t_version
+        xComment &= Form1.Text & " " & Class_Texte.t_version
         Try
             Dim yFilestream As New FileStream(filename, FileMode.Create)
             Dim xEncoding = System.Text.Encoding.GetEncoding(1252)
@@ -156,7 +156,7 @@ Module Module1
             yXmlTextWriter.WriteEndDocument()
             yXmlTextWriter.Flush()
             yXmlTextWriter.Close()
-            If verbose Then MessageBox.Show(Class1.t_Datengespeichert & filename, Form1.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            If verbose Then MessageBox.Show(Class_Texte.t_Datengespeichert & filename, Form1.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             If verbose Then MessageBox.Show(ex.Message(), "Write Error! ", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
@@ -202,7 +202,7 @@ Module Module1
 
             Form1.Cursor = Cursors.Default
         End Try
-        MessageBox.Show(Class1.t_SaveXLS & vbCrLf & fileName, Form1.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(Class_Texte.t_SaveXLS & vbCrLf & fileName, Form1.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
         yOutputFile.Close()
     End Sub
 

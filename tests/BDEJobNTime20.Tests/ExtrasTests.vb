@@ -21,7 +21,7 @@ Public Class ExtrasTests
             End Sub,
             Type("Größe: 1"), Press(DialogResult.OK), Press(DialogResult.OK),
             Use(Of FormAbout)(Sub(a)
-                                  Assert.Contains(Class1.t_version, a.LabelX_Name.Text)
+                                  Assert.Contains(Class_Texte.t_version, a.LabelX_Name.Text)
                                   a.ButtonX_Exit.PerformClick()
                               End Sub))
         Assert.DoesNotContain("Größe: 1", Seen(1))

@@ -1,4 +1,4 @@
-Public Class Class1
+Public Class Class_Texte
     'JobNTime20 Win
     Public Const t_DEUTSCH As Integer = 0
     Public Const t_ENGLISH As Integer = 1
