@@ -75,17 +75,17 @@ Public Class Form1
         DT1.BeginInit()
         Dim Column1 As DataColumn = DT1.Columns.Add("Index", Type.GetType("System.Int32"))
         Column1.AutoIncrement = True
-        Dim Column2 As DataColumn = DT1.Columns.Add("Id", Type.GetType("System.String"))
-        Dim Column3 As DataColumn = DT1.Columns.Add("Type", Type.GetType("System.String"))
-        Dim Column4 As DataColumn = DT1.Columns.Add("Job", Type.GetType("System.String"))
-        Dim Column5 As DataColumn = DT1.Columns.Add("User", Type.GetType("System.String"))
-        Dim Column6 As DataColumn = DT1.Columns.Add("DateStart", Type.GetType("System.DateTime"))
-        Dim Column7 As DataColumn = DT1.Columns.Add("DateEnd", Type.GetType("System.DateTime"))
-        Dim Column8 As DataColumn = DT1.Columns.Add("xTime", Type.GetType("System.TimeSpan"))
-        Dim Column9 As DataColumn = DT1.Columns.Add("xValue", Type.GetType("System.Decimal"))
-        Dim Column10 As DataColumn = DT1.Columns.Add("xInfo1", Type.GetType("System.String"))
-        Dim Column11 As DataColumn = DT1.Columns.Add("OrderID", Type.GetType("System.String"))
-        Dim Column12 As DataColumn = DT1.Columns.Add("Mark1Intern", Type.GetType("System.String"))
+        DT1.Columns.Add("Id", Type.GetType("System.String"))
+        DT1.Columns.Add("Type", Type.GetType("System.String"))
+        DT1.Columns.Add("Job", Type.GetType("System.String"))
+        DT1.Columns.Add("User", Type.GetType("System.String"))
+        DT1.Columns.Add("DateStart", Type.GetType("System.DateTime"))
+        DT1.Columns.Add("DateEnd", Type.GetType("System.DateTime"))
+        DT1.Columns.Add("xTime", Type.GetType("System.TimeSpan"))
+        DT1.Columns.Add("xValue", Type.GetType("System.Decimal"))
+        DT1.Columns.Add("xInfo1", Type.GetType("System.String"))
+        DT1.Columns.Add("OrderID", Type.GetType("System.String"))
+        DT1.Columns.Add("Mark1Intern", Type.GetType("System.String"))
         DT1.EndInit()
 
 
@@ -96,11 +96,11 @@ Public Class Form1
         End With
 
         DT_Names.BeginInit()
-        Dim ColumnNames1 As DataColumn = DT_Names.Columns.Add("NameId", Type.GetType("System.String"))
-        Dim ColumnNames2 As DataColumn = DT_Names.Columns.Add("Name1", Type.GetType("System.String"))
-        Dim ColumnNames3 As DataColumn = DT_Names.Columns.Add("Rfid1", Type.GetType("System.String"))
-        Dim ColumnNames4 As DataColumn = DT_Names.Columns.Add("Picture1", Type.GetType("System.String"))
-        Dim ColumnNames5 As DataColumn = DT_Names.Columns.Add("Message1", Type.GetType("System.String"))
+        DT_Names.Columns.Add("NameId", Type.GetType("System.String"))
+        DT_Names.Columns.Add("Name1", Type.GetType("System.String"))
+        DT_Names.Columns.Add("Rfid1", Type.GetType("System.String"))
+        DT_Names.Columns.Add("Picture1", Type.GetType("System.String"))
+        DT_Names.Columns.Add("Message1", Type.GetType("System.String"))
         DT_Names.EndInit()
 
         With BindingSource_Name

@@ -69,8 +69,8 @@ Partial Public Class Form1A_Table
     'Stammdaten
     Private Sub ButtonItem2_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem2.Click
 
-        ' Adding is blocked only while the demo panel is visible. With Demo_Max 10 and 10 rows,
-        ' the 11th add is refused.
+        ' Adding is blocked only while the demo panel is visible. With Demo_Max 12 and 12 rows,
+        ' the 13th add is refused.
         If (Form1.PanelDemo.Visible = True And Form1.BindingSource_Name.Count >= Form1.Demo_Max) Then
             MessageBox.Show("Sorry: Die kostenfreie Demoversion erlaubt nur maximal " & Form1.Demo_Max.ToString & " Datensätze",
                             "Limit Demoversion", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

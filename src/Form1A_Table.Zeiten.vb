@@ -56,7 +56,7 @@ Partial Public Class Form1A_Table
                                     myDGV.Columns(myString(1)).Width = CType(myString(4), Integer)
                                 Catch ex As Exception
                                     If Form1.Button_DebugMode.Checked = True Then
-                                        MessageBox.Show(Value2 & Chr(13) & Chr(10) & ex.Message)
+                                        MessageBox.Show(Value2 & vbCrLf & ex.Message)
                                     End If
                                 End Try
                             Case "PrintIndex"
@@ -522,7 +522,7 @@ Partial Public Class Form1A_Table
 
         If myIndex >= 0 Then
             If Form1.Button_DebugMode.Checked = True Then
-                MessageBox.Show("Anmeldung gefunden. Abmeldung starten" & Chr(13) & Chr(10) & myIndex.ToString)
+                MessageBox.Show("Anmeldung gefunden. Abmeldung starten" & vbCrLf & myIndex.ToString)
             End If
 
             Dim myDRV As DataRowView

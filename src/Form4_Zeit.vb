@@ -169,10 +169,10 @@ Public Class Form4_Zeit
     ''' </summary>
     Private Sub TextBoxX1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxX1.KeyPress, TextBoxX3.KeyPress
         Select Case e.KeyChar
-            Case Chr(13)
+            Case ControlChars.Cr
                 TextBox_Bemerkung.Focus()
 
-            Case Chr(9)
+            Case ControlChars.Tab
 
                 MsgBox("aa")
                 TextBox_Bemerkung.Focus()

@@ -97,7 +97,7 @@ Public Class Form_Setup
 
         ' The INI path is the data file label plus ".ini", for example "jobs.dat" becomes
         ' "jobs.dat.ini".
-        SaveINIValues(My.Forms.Form1.LabelDataFile.Text & ".ini")
+        SaveINIValues(My.Forms.Form1.LabelDataFile.Text & Form1._INIList)
 
         Me.Close()
     End Sub
@@ -171,10 +171,10 @@ Public Class Form_Setup
 
     Private Sub CheckBoxPassword_CheckedChanged(sender As Object, e As System.EventArgs) Handles CheckBoxPassword.CheckedChanged
         If CheckBoxPassword.Checked = True Then
-            ' Chr(0) turns masking off. Chr(42) restores the "*" set in the designer.
-            TextBoxX_Password.PasswordChar = Chr(0)
+            ' NullChar turns masking off, and "*" restores the mask set in the designer.
+            TextBoxX_Password.PasswordChar = ControlChars.NullChar
         Else
-            TextBoxX_Password.PasswordChar = Chr(42)
+            TextBoxX_Password.PasswordChar = "*"c
         End If
     End Sub
 

@@ -165,7 +165,6 @@ Module Module1
     End Function
 
     Public Sub SaveFile2XLS(xTrennzeichen As Char, myDGVx As DataGridView)
-        Dim xZeichen As Char = xTrennzeichen
         Dim fileName As String
         ' The emptiness check uses BindingSource1, but the rows written come from the grid passed
         ' in.
@@ -190,10 +189,10 @@ Module Module1
             For Each row As DataGridViewRow In myDGVx.Rows
                 For Each col As DataGridViewCell In row.Cells
                     If col.Visible = True Then
-                        zeile &= System.Convert.ToString(col.Value) & xZeichen
+                        zeile &= System.Convert.ToString(col.Value) & xTrennzeichen
                     End If
                 Next
-                zeile = zeile.TrimEnd(xZeichen)
+                zeile = zeile.TrimEnd(xTrennzeichen)
                 yOutputFile.WriteLine(zeile)
                 zeile = ""
             Next
@@ -267,16 +266,13 @@ Module Module1
     ''' empty list leaves the file untouched.
     ''' </summary>
     Public Sub SaveConfigFile(myFile As String)
-        Dim rowindex As Integer
         Dim liste As String
 
         Dim dr As DialogResult
         dr = MessageBox.Show("Listenwerte in Datei speichern? Dann stehen die Werte auch für den nächsten Benutzer zur Verfügung!", "Save LIST", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If dr = Windows.Forms.DialogResult.No Then Exit Sub
 
-        rowindex = 0
-        rowindex += Form1._GBListeJobList.Count
-        If rowindex <= 0 Then
+        If Form1._GBListeJobList.Count <= 0 Then
             Exit Sub
         End If
 
@@ -315,7 +311,7 @@ Module Module1
         mycombo.Items.Clear()
         For Each mylist As String In myliste
             mycombo.Items.Add(mylist)
-            CType(mycombo, System.Windows.Forms.ComboBox).AutoCompleteCustomSource.Add(mylist)
+            mycombo.AutoCompleteCustomSource.Add(mylist)
         Next
     End Sub
 
